@@ -1,0 +1,77 @@
+Public Class Customers
+
+    Private Sub CustomersTableBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles CustomersTableBindingNavigatorSaveItem.Click
+        Try
+            ' Commits the cell and row still being edited, or UpdateAll would not see them.
+            Me.Validate()
+            Me.CustomersTableBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.ViralDataSet)
+        Catch ex As Exception
+            Main.Errormsg(ex, sender)
+        End Try
+    End Sub
+
+    Private Sub Customers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            Me.CustomersTableTableAdapter.Fill(Me.ViralDataSet.CustomersTable)
+
+        Catch ex As Exception
+            Main.Errormsg(ex, sender)
+        End Try
+    End Sub
+
+    Private Sub QuickSearchText_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles QuickSearchText.TextChanged, QuickSearchCombo.TextChanged
+        Try
+            Dim Source As String
+            ' Both boxes raise this handler, so changing the field re-filters at once; either box
+            ' empty clears the filter.
+            If Not QuickSearchText.Text = "" And Not QuickSearchCombo.Text = "" Then
+                ' Single quotes are doubled so a quote typed in the search box stays inside the
+                ' filter's string literal.
+                Source = Replace(QuickSearchText.Text, "'", "''")
+                If QuickSearchCombo.Text = "Name" Then
+                    Me.CustomersTableBindingSource.Filter = "Name like '%" + Source + "%'"
+                ElseIf QuickSearchCombo.Text = "Mob Num" Then
+                    Me.CustomersTableBindingSource.Filter = "Mob_Num like '%" + Source + "%'"
+                ElseIf QuickSearchCombo.Text = "Address" Then
+                    Me.CustomersTableBindingSource.Filter = "Address like '%" + Source + "%'"
+                ElseIf QuickSearchCombo.Text = "National ID" Then
+                    Me.CustomersTableBindingSource.Filter = "National_ID like '%" + Source + "%'"
+                ElseIf QuickSearchCombo.Text = "Notes" Then
+                    Me.CustomersTableBindingSource.Filter = "Notes like '%" + Source + "%'"
+                End If
+            Else
+                Me.CustomersTableBindingSource.RemoveFilter()
+            End If
+        Catch
+            ' If the filter expression cannot be applied, all rows are shown again rather than an
+            ' error.
+            Me.CustomersTableBindingSource.RemoveFilter()
+        End Try
+    End Sub
+
+
+    Private Sub ServicesButton_Click(sender As Object, e As EventArgs) Handles ServicesButton.Click
+        Try
+            If CustomersTableDataGridView.SelectedRows.Count > 0 Or CustomersTableDataGridView.SelectedCells.Count > 0 Then
+                ' The ID comes from the hidden ID column, so that column must stay in the grid.
+                Dim ID As Integer = CInt(CustomersTableDataGridView.CurrentRow.Cells(Me.CustomerIDColumn.Name).Value)
+                CustomerServices.Show()
+                CustomerServices.custID = ID
+                CustomerServices.ServicesTableTableAdapter.FillByID(CustomerServices.ViralDataSet.ServicesTable, ID)
+            Else
+                MsgBox("Please select one cell/row or more first!", MsgBoxStyle.Critical, "Missing selection")
+            End If
+        Catch ex As Exception
+            Main.Errormsg(ex, sender)
+        End Try
+    End Sub
+
+    Private Sub CustomersTableDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles CustomersTableDataGridView.KeyDown
+        If e.KeyCode = Keys.F1 Then
+            ' F1 goes through the button so both share one path.
+            ServicesButton.PerformClick()
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,51 @@
+Public Class EmployeeFees
+    Public employeeid As Integer = 0
+    Private Sub FeesTableBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles FeesTableBindingNavigatorSaveItem.Click
+        Try
+            ' Validate and EndEdit push the cell still being edited into the dataset first;
+            ' without them UpdateAll would miss it.
+            Me.Validate()
+            Me.FeesTableBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.ViralDataSet)
+
+        Catch ex As Exception
+            Main.Errormsg(ex, sender)
+        End Try
+    End Sub
+
+    Private Sub QuickSearchText_TextChanged(sender As Object, e As EventArgs) Handles QuickSearchText.TextChanged, QuickSearchCombo.TextChanged
+        Try
+            If QuickSearchText.Text <> "" And QuickSearchCombo.Text <> "" Then
+                ' Apostrophes are doubled so typed text can't close the quoted literal inside the
+                ' filter expression.
+                Dim st As String = Replace(QuickSearchText.Text, "'", "''")
+                If QuickSearchCombo.Text = "Name" Then
+                    FeesTableBindingSource.Filter = "Name like '%" + st + "%'"
+                ElseIf QuickSearchCombo.Text = "Tasks Summary" Then
+                    FeesTableBindingSource.Filter = "Tasks_Summary like '%" + st + "%'"
+                ElseIf QuickSearchCombo.Text = "Technique" Then
+                    FeesTableBindingSource.Filter = "Technique like '%" + st + "%'"
+                ElseIf QuickSearchCombo.Text = "Notes" Then
+                    FeesTableBindingSource.Filter = "Notes like '%" + st + "%'"
+                End If
+
+            Else
+                FeesTableBindingSource.RemoveFilter()
+            End If
+        Catch es As Exception
+            ' If the filter expression is rejected, every row is shown instead.
+            FeesTableBindingSource.RemoveFilter()
+        End Try
+    End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Zero means no employee has been chosen yet.
+        If employeeid = 0 Then
+            MsgBox("Please select an employee first", MsgBoxStyle.Critical, "Missing Customer")
+        Else
+            FeesAdd.ShowDialog()
+        End If
+
+    End Sub
+
+End Class
