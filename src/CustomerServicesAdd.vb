@@ -12,13 +12,13 @@ Public Class CustomerServicesAdd
                 ' An empty or malformed cost makes Decimal.Parse throw, so nothing is inserted and
                 ' the form stays open with its input kept.
                 CustomerServices.ServicesTableTableAdapter.Insert(CustomerID,
-                                                                Replace(ServiceText.Text, "'", "''"),
+                                                                ServiceText.Text,
                                                                 DOSpicker.Value,
                                                                 Deadlinepicker.Value,
-                                                                Replace(DescriptionText.Text, "'", "''"),
+                                                                DescriptionText.Text,
                                                                 Decimal.Parse(TotalCostText.Text),
                                                                 False,
-                                                                Replace(NotesText.Text, "'", "''"))
+                                                                NotesText.Text)
                 ' The reload has to follow the insert so the customer's list shows the new row.
                 CustomerServices.ServicesTableTableAdapter.FillByID(CustomerServices.ViralDataSet.ServicesTable, CustomerID)
 

@@ -12,15 +12,21 @@ Public Class Customers
     End Sub
 
     Private Sub Customers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Under Mono a grid that shows its new row loses the rows that fill its empty list, so
+        ' the new row is hidden while the list fills.
+        CustomersTableDataGridView.AllowUserToAddRows = False
         Try
             Me.CustomersTableTableAdapter.Fill(Me.ViralDataSet.CustomersTable)
 
         Catch ex As Exception
             Main.Errormsg(ex, sender)
         End Try
+        CustomersTableDataGridView.AllowUserToAddRows = True
     End Sub
 
     Private Sub QuickSearchText_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles QuickSearchText.TextChanged, QuickSearchCombo.TextChanged
+        ' As in Load: a filter can take the list from empty to full.
+        CustomersTableDataGridView.AllowUserToAddRows = False
         Try
             Dim Source As String
             ' Both boxes raise this handler, so changing the field re-filters at once; either box
@@ -48,6 +54,7 @@ Public Class Customers
             ' error.
             Me.CustomersTableBindingSource.RemoveFilter()
         End Try
+        CustomersTableDataGridView.AllowUserToAddRows = True
     End Sub
 
 

@@ -13,11 +13,15 @@ Public Class Employees
     End Sub
 
     Private Sub Employees_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono a grid that shows its new row loses the rows that fill its empty list, so
+        ' the new row is hidden while the list fills.
+        EmployeesTableDataGridView.AllowUserToAddRows = False
         Try
             Me.EmployeesTableTableAdapter.Fill(Me.ViralDataSet.EmployeesTable)
         Catch ex As Exception
             Main.Errormsg(ex, sender)
         End Try
+        EmployeesTableDataGridView.AllowUserToAddRows = True
     End Sub
 
     ''' <summary>
@@ -25,6 +29,8 @@ Public Class Employees
     ''' typed.
     ''' </summary>
     Private Sub QuickSearchText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuickSearchText.TextChanged, QuickSearchCombo.TextChanged
+        ' As in Load: a filter can take the list from empty to full.
+        EmployeesTableDataGridView.AllowUserToAddRows = False
         Try
             If QuickSearchText.Text <> "" And QuickSearchCombo.Text <> "" Then 'makes sure it won't filter unless it has search phrase
                 Dim searchstring = Replace(QuickSearchText.Text, "'", "''") 'prevents errors destroying filter string terminator char
@@ -47,6 +53,7 @@ Public Class Employees
             ' instead.
             Me.EmployeesTableBindingSource.RemoveFilter()
         End Try
+        EmployeesTableDataGridView.AllowUserToAddRows = True
     End Sub
 
     Private Sub PaymentsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaymentsButton.Click

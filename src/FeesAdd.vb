@@ -26,7 +26,7 @@ Public Class FeesAdd
 
                 ' Empty cost text makes Decimal.Parse throw. The catch reports it and the dialog
                 ' stays open.
-                EmployeeFees.FeesTableTableAdapter.Insert(employeeid, Me.DOPpicker.Value, Replace(Me.TasksSummaryText.Text, "'", "''"), Decimal.Parse(Me.TotalCostText.Text), Replace(Me.TechniqueText.Text, "'", "''"), Replace(Me.NotesText.Text, "'", "''"))
+                EmployeeFees.FeesTableTableAdapter.Insert(employeeid, Me.DOPpicker.Value, Me.TasksSummaryText.Text, Decimal.Parse(Me.TotalCostText.Text), Me.TechniqueText.Text, Me.NotesText.Text)
 
                 ' Reload so the fee list shows the new row.
                 EmployeeFees.FeesTableTableAdapter.FillByID(EmployeeFees.ViralDataSet.FeesTable, employeeid)

@@ -24,7 +24,7 @@ Public Class ServicesFeesAdd
                     Case Else
                         ' Empty text or a second decimal point makes Decimal.Parse throw; the
                         ' Catch reports it and the dialog stays open.
-                        ServicesFees.ServiceCostTableTableAdapter.Insert(ServiceID, DOPpicker.Value, Replace(TechniqueText.Text, "'", "''"), Decimal.Parse(TotalCostText.Text), Replace(NotesText.Text, "'", "''"))
+                        ServicesFees.ServiceCostTableTableAdapter.Insert(ServiceID, DOPpicker.Value, TechniqueText.Text, Decimal.Parse(TotalCostText.Text), NotesText.Text)
                         ' Refills only this customer's fee rows so the list shows the new entry.
                         ServicesFees.ServiceCostTableTableAdapter.FillByID(ServicesFees.ViralDataSet.ServiceCostTable, ServiceID)
                         Me.clearall()

@@ -1,0 +1,118 @@
+Imports System.IO
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test runs on a fresh database made from src/Viral.sql, with the program's default forms
+''' made anew, and answers from the test the modal windows that the program opens.
+''' </summary>
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    ''' <summary>Each message box that was answered, as "caption: text".</summary>
+    Protected ReadOnly Messages As New List(Of String)
+
+    Protected Sub New()
+        Directory.CreateDirectory(Folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
+        Query(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Viral.sql")))
+    End Sub
+
+    Friend Shared ReadOnly Property Forms As Global.Viral.My.MyProject.MyForms
+        Get
+            Return Global.Viral.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Runs sql on the test's database, its values as @p0, @p1 ..., and returns what it reads.</summary>
+    Protected Function Query(sql As String, ParamArray values As Object()) As DataTable
+        Using connection As New SqliteConnection("Data Source=" & Path.Combine(Folder, "Viral.db"))
+            Dim command As New SqliteCommand(sql, connection)
+            For index As Integer = 0 To values.Length - 1
+                command.Parameters.Add(New SqliteParameter("@p" & index, values(index)))
+            Next
+            Dim table As New DataTable()
+            Call New SqliteDataAdapter(command).Fill(table)
+            Return table
+        End Using
+    End Function
+
+    ''' <summary>Inserts a row and returns the ID that the database gave it.</summary>
+    Protected Function Seed(table As String, columns As String, ParamArray values As Object()) As Integer
+        Dim parameters = Enumerable.Range(0, values.Length).Select(Function(i) "@p" & i)
+        Return CInt(Query("INSERT INTO " & table & " (" & columns & ") VALUES (" & String.Join(",", parameters) & "); SELECT last_insert_rowid()", values).Rows(0)(0))
+    End Function
+
+    ''' <summary>The rows that a query reads, each as its values joined by "|".</summary>
+    Protected Function Stored(sql As String) As String()
+        Return Query(sql).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Runs action while a timer answers the modal windows that it opens: a message box is
+    ''' recorded in Messages and gets answer; any other modal form is handed once to onDialog,
+    ''' from the form's own message loop, and closed after it if still open.
+    ''' </summary>
+    Protected Sub Answering(action As Action, Optional answer As DialogResult = DialogResult.OK, Optional onDialog As Action(Of Form) = Nothing)
+        Dim seen As New HashSet(Of Form)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso seen.Add(f)).ToList()
+                        If form.GetType().Name = "MessageBoxForm" Then
+                            Messages.Add(form.Text & ": " & CStr(form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)))
+                            form.DialogResult = answer
+                        Else
+                            form.BeginInvoke(Sub()
+                                                 onDialog(form)
+                                                 If form.Visible Then form.Close()
+                                             End Sub)
+                        End If
+                    Next
+                End Sub
+            timer.Start()
+            action()
+        End Using
+    End Sub
+
+    ''' <summary>Shows Main and clicks one of its buttons, as a user opens a form.</summary>
+    Protected Sub ClickOnMain(button As String)
+        Forms.Main.Show()
+        Answering(Sub() CType(Forms.Main.Controls(button), Button).PerformClick())
+    End Sub
+
+    ''' <summary>Raises an event on a control as the keyboard would, through its On... method.</summary>
+    Protected Shared Sub Raise(control As Control, onEvent As String, e As EventArgs)
+        GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>Selects a grid's row as a click on one of its cells would.</summary>
+    Protected Shared Sub SelectRow(grid As DataGridView, index As Integer)
+        grid.CurrentCell = grid.Rows(index).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+    End Sub
+
+    ''' <summary>What a grid shows in the column bound to a data column, row by row.</summary>
+    Protected Shared Function Shown(grid As DataGridView, column As String) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Cell(r, column).Value.ToString()).ToArray()
+    End Function
+
+    ''' <summary>Sets a grid cell as typing into it would.</summary>
+    Protected Shared Sub Edit(grid As DataGridView, row As Integer, column As String, value As Object)
+        Cell(grid.Rows(row), column).Value = value
+    End Sub
+
+    Private Shared Function Cell(row As DataGridViewRow, column As String) As DataGridViewCell
+        Return row.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName = column)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' Setting a default instance to Nothing disposes it, so the next test gets a new one.
+        For Each formProperty In GetType(Global.Viral.My.MyProject.MyForms).GetProperties().Where(Function(p) GetType(Form).IsAssignableFrom(p.PropertyType))
+            formProperty.SetValue(Forms, Nothing)
+        Next
+        Directory.Delete(Folder, True)
+    End Sub
+End Class
