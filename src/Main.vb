@@ -31,7 +31,8 @@ Public Class Main
 
             ' Semicolons replace colons, which Windows file names reject. The log uses the same
             ' stamp, so each image can be matched to its log line.
-            screenshot_image.Save(Application.StartupPath & "\Errors\" & DateTime.Now.ToString("dd-MM-yyyy hh;mm;ss") & ".jpeg", ImageFormat.Jpeg)
+            ' Native code saves the image, so the path takes the system's own separator.
+            screenshot_image.Save(Path.Combine(Application.StartupPath, "Errors", DateTime.Now.ToString("dd-MM-yyyy hh;mm;ss") & ".jpeg"), ImageFormat.Jpeg)
 
         Catch ex As Exception
 

@@ -14,6 +14,10 @@ Public MustInherit Class ProgramTest
     Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     ''' <summary>Each message box that was answered, as "caption: text".</summary>
     Protected ReadOnly Messages As New List(Of String)
+    Private ReadOnly Started As Date = Date.Now
+    Private Shared ReadOnly ErrorLog As String = Path.Combine(Application.StartupPath, "Errors.txt")
+    Private Shared ReadOnly Screenshots As String = Path.Combine(Application.StartupPath, "Errors")
+    Private ReadOnly LogBefore As String = If(File.Exists(ErrorLog), File.ReadAllText(ErrorLog), Nothing)
 
     Protected Sub New()
         Directory.CreateDirectory(Folder)
@@ -108,11 +112,30 @@ Public MustInherit Class ProgramTest
         Return row.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName = column)
     End Function
 
+    ''' <summary>The lines that the test added to Errors.txt beside the program.</summary>
+    Protected Function NewErrorLines() As String()
+        Return If(File.Exists(ErrorLog), File.ReadAllText(ErrorLog), "").Substring(If(LogBefore, "").Length).Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ''' <summary>The screenshots that the test added to the Errors folder beside the program.</summary>
+    Protected Function NewScreenshots() As String()
+        Return If(Directory.Exists(Screenshots), Directory.GetFiles(Screenshots).Where(Function(f) File.GetLastWriteTime(f) >= Started).ToArray(), {})
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         ' Setting a default instance to Nothing disposes it, so the next test gets a new one.
         For Each formProperty In GetType(Global.Viral.My.MyProject.MyForms).GetProperties().Where(Function(p) GetType(Form).IsAssignableFrom(p.PropertyType))
             formProperty.SetValue(Forms, Nothing)
         Next
         Directory.Delete(Folder, True)
+        ' The error reports that the test made are taken out of the program's folder again.
+        For Each shot In NewScreenshots()
+            File.Delete(shot)
+        Next
+        If LogBefore IsNot Nothing Then
+            File.WriteAllText(ErrorLog, LogBefore)
+        ElseIf File.Exists(ErrorLog) Then
+            File.Delete(ErrorLog)
+        End If
     End Sub
 End Class
