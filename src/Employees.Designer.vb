@@ -154,6 +154,8 @@ Partial Class Employees
         '
         Me.QuickSearchText.Name = "QuickSearchText"
         Me.QuickSearchText.Size = New System.Drawing.Size(150, 25)
+        ' Mono lays a tool strip text box out as wide as its text; the minimum keeps this width.
+        Me.QuickSearchText.TextBox.MinimumSize = Me.QuickSearchText.Size
         '
         'ToolStripLabel2
         '

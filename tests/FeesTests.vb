@@ -32,11 +32,7 @@ Public Class FeesTests
         Answering(Sub() Forms.EmployeeFees.BindingNavigatorAddNewItem.PerformClick())
         Assert.Equal({"Missing Customer: Please select an employee first"}, Messages)
         Messages.Clear()
-        ClickOnMain("EmployeesButton")
-        Answering(Sub()
-                      SelectRow(Forms.Employees.EmployeesTableDataGridView, 0)
-                      Forms.Employees.PaymentsButton.PerformClick()
-                  End Sub)
+        Choose("EmployeesButton", Forms.Employees.EmployeesTableDataGridView, Forms.Employees.PaymentsButton)
         Dim dialog As Global.Viral.FeesAdd = Forms.FeesAdd
         Answering(Sub() Forms.EmployeeFees.BindingNavigatorAddNewItem.PerformClick(), DialogResult.Yes,
                   Sub()
@@ -57,11 +53,7 @@ Public Class FeesTests
     <Fact>
     Public Sub ErrorReportNamesTheControlAndErrorSavesAScreenshotAndLogsALine()
         Seed("EmployeesTable", "Name", "Ann")
-        ClickOnMain("EmployeesButton")
-        Answering(Sub()
-                      SelectRow(Forms.Employees.EmployeesTableDataGridView, 0)
-                      Forms.Employees.PaymentsButton.PerformClick()
-                  End Sub)
+        Choose("EmployeesButton", Forms.Employees.EmployeesTableDataGridView, Forms.Employees.PaymentsButton)
         Dim dialog As Global.Viral.FeesAdd = Forms.FeesAdd
         Answering(Sub() Forms.EmployeeFees.BindingNavigatorAddNewItem.PerformClick(), DialogResult.Yes,
                   Sub()

@@ -35,11 +35,7 @@ Public Class PaymentsTests
         Answering(Sub() Forms.ServicesFees.BindingNavigatorAddNewItem.PerformClick())
         Assert.Equal({"Missing Customer: Please select a service first"}, Messages)
         Messages.Clear()
-        ClickOnMain("ServicesButton")
-        Answering(Sub()
-                      SelectRow(Forms.CustomerServices.ServicesTableDataGridView, 0)
-                      Forms.CustomerServices.PaymentsButton.PerformClick()
-                  End Sub)
+        Choose("ServicesButton", Forms.CustomerServices.ServicesTableDataGridView, Forms.CustomerServices.PaymentsButton)
         Dim form As Global.Viral.ServicesFees = Forms.ServicesFees
         Dim dialog As Global.Viral.ServicesFeesAdd = Forms.ServicesFeesAdd
         Answering(Sub() form.BindingNavigatorAddNewItem.PerformClick(), DialogResult.Yes,

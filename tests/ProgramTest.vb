@@ -88,6 +88,15 @@ Public MustInherit Class ProgramTest
         Answering(Sub() CType(Forms.Main.Controls(button), Button).PerformClick())
     End Sub
 
+    ''' <summary>Opens a list from Main, selects its first row and clicks a button, as a user chooses a record.</summary>
+    Protected Sub Choose(mainButton As String, grid As DataGridView, button As ToolStripItem)
+        ClickOnMain(mainButton)
+        Answering(Sub()
+                      SelectRow(grid, 0)
+                      button.PerformClick()
+                  End Sub)
+    End Sub
+
     ''' <summary>Raises an event on a control as the keyboard would, through its On... method.</summary>
     Protected Shared Sub Raise(control As Control, onEvent As String, e As EventArgs)
         GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})

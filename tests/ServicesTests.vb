@@ -35,11 +35,7 @@ Public Class ServicesTests
         Answering(Sub() form.BindingNavigatorAddNewItem.PerformClick())
         Assert.Equal({"Missing Customer: Please select a customer first"}, Messages)
         Messages.Clear()
-        ClickOnMain("CustomersButton")
-        Answering(Sub()
-                      SelectRow(Forms.Customers.CustomersTableDataGridView, 0)
-                      Forms.Customers.ServicesButton.PerformClick()
-                  End Sub)
+        Choose("CustomersButton", Forms.Customers.CustomersTableDataGridView, Forms.Customers.ServicesButton)
         Dim dialog As Global.Viral.CustomerServicesAdd = Forms.CustomerServicesAdd
         Answering(Sub() form.BindingNavigatorAddNewItem.PerformClick(), DialogResult.Yes,
                   Sub()
@@ -62,11 +58,7 @@ Public Class ServicesTests
     <Fact>
     Public Sub AddWithAnEmptyOrMalformedCostReportsItStoresNothingAndKeepsTheInput()
         Seed("ServicesTable", "Cust_ID,Service", Seed("CustomersTable", "Name", "Ann"), "Logo")
-        ClickOnMain("CustomersButton")
-        Answering(Sub()
-                      SelectRow(Forms.Customers.CustomersTableDataGridView, 0)
-                      Forms.Customers.ServicesButton.PerformClick()
-                  End Sub)
+        Choose("CustomersButton", Forms.Customers.CustomersTableDataGridView, Forms.Customers.ServicesButton)
         Dim dialog As Global.Viral.CustomerServicesAdd = Forms.CustomerServicesAdd
         Dim stillOpen As New List(Of String)
         For Each cost In {"", "1.2.3"}
@@ -104,12 +96,8 @@ Public Class ServicesTests
         Seed("ServiceCostTable", "Service_ID,Cost", logo, 200D)
         Seed("ServiceCostTable", "Service_ID,Cost", logo, 150D)
         Seed("ServiceCostTable", "Service_ID,Cost", site, 300D)
-        ClickOnMain("ServicesButton")
         Dim form As Global.Viral.CustomerServices = Forms.CustomerServices
-        Answering(Sub()
-                      SelectRow(form.ServicesTableDataGridView, 0)
-                      form.PaymentsButton.PerformClick()
-                  End Sub)
+        Choose("ServicesButton", form.ServicesTableDataGridView, form.PaymentsButton)
         Dim payments As Global.Viral.ServicesFees = Forms.ServicesFees
         Assert.Equal(logo, payments.serviceid)
         Assert.Equal({"200", "150"}, Shown(payments.ServiceCostTableDataGridView, "Cost"))
