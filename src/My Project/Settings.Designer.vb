@@ -10,7 +10,6 @@ Namespace My
         Public Shared ReadOnly Property [Default] As MySettings = CType(Synchronized(New MySettings()), MySettings)
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|Viral.db")>
         Public ReadOnly Property ViralConnectionString() As String
             Get
