@@ -46,7 +46,7 @@ Namespace ViralDataSetTableAdapters
     ''' the grids show; only the table's own columns are written.
     ''' </summary>
     Public MustInherit Class TableAdapter
-        Public Property ClearBeforeFill As Boolean
+        Public Property ClearBeforeFill As Boolean = True
         Friend ReadOnly TableName As String
         Private ReadOnly SelectSql As String
         Private ReadOnly FilterColumn As String
@@ -73,9 +73,9 @@ Namespace ViralDataSetTableAdapters
         ''' A command whose parameters take the row's values of columns; one that names
         ''' @Original_ID also takes the row's ID as it was read.
         ''' </summary>
-        Private Shared Function NewCommand(connection As SqliteConnection, sql As String, Optional columns As String() = Nothing) As SqliteCommand
+        Private Shared Function NewCommand(connection As SqliteConnection, sql As String, ParamArray columns As String()) As SqliteCommand
             Dim command As New SqliteCommand(sql, connection)
-            For Each column In If(columns, {})
+            For Each column In columns
                 command.Parameters.Add(New SqliteParameter("@" & column) With {.SourceColumn = column})
             Next
             If sql.Contains("@Original_ID") Then
