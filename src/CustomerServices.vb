@@ -8,6 +8,8 @@ Public Class CustomerServices
         Try
             ' Commits the cell still being edited, so UpdateAll saves it too.
             Me.Validate()
+            ' Mono's Validate does nothing, so the grid ends its cell edit itself.
+            Me.ServicesTableDataGridView.EndEdit()
             Me.ServicesTableBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.ViralDataSet)
         Catch ex As Exception

@@ -4,6 +4,8 @@ Public Class Customers
         Try
             ' Commits the cell and row still being edited, or UpdateAll would not see them.
             Me.Validate()
+            ' Mono's Validate does nothing, so the grid ends its cell edit itself.
+            Me.CustomersTableDataGridView.EndEdit()
             Me.CustomersTableBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.ViralDataSet)
         Catch ex As Exception

@@ -5,6 +5,8 @@ Public Class EmployeeFees
             ' Validate and EndEdit push the cell still being edited into the dataset first;
             ' without them UpdateAll would miss it.
             Me.Validate()
+            ' Mono's Validate does nothing, so the grid ends its cell edit itself.
+            Me.FeesTableDataGridView.EndEdit()
             Me.FeesTableBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.ViralDataSet)
 

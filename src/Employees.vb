@@ -5,6 +5,8 @@ Public Class Employees
             ' Validate commits the cell still being edited and EndEdit pushes the current row into
             ' the dataset; without both, the last change is left out of UpdateAll.
             Me.Validate()
+            ' Mono's Validate does nothing, so the grid ends its cell edit itself.
+            Me.EmployeesTableDataGridView.EndEdit()
             Me.EmployeesTableBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.ViralDataSet)
         Catch ex As Exception

@@ -7,6 +7,8 @@ Public Class ServicesFees
         Try
             ' Commits any cell still being edited so UpdateAll saves it.
             Me.Validate()
+            ' Mono's Validate does nothing, so the grid ends its cell edit itself.
+            Me.ServiceCostTableDataGridView.EndEdit()
             Me.ServiceCostTableBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.ViralDataSet)
 

@@ -16,9 +16,9 @@ Public Class FeesTests
         Assert.Equal({"Bob"}, Shown(grid, "Name"))
         form.QuickSearchText.Text = ""
         Answering(Sub()
-                      Edit(grid, 0, "Technique", "Cash")
                       SelectRow(grid, 1)
                       form.BindingNavigatorDeleteItem.PerformClick()
+                      Edit(grid, 0, "Technique", "Cash")
                       form.FeesTableBindingNavigatorSaveItem.PerformClick()
                   End Sub)
         Assert.Empty(Messages)

@@ -18,9 +18,9 @@ Public Class PaymentsTests
         form.QuickSearchText.Text = ""
         Assert.Equal("Total Cost: 350.00", form.TotalCostLabel.Text)
         Answering(Sub()
-                      Edit(grid, 0, "Notes", "Late")
                       SelectRow(grid, 1)
                       form.BindingNavigatorDeleteItem.PerformClick()
+                      Edit(grid, 0, "Notes", "Late")
                       form.ServiceCostTableBindingNavigatorSaveItem.PerformClick()
                   End Sub)
         Assert.Empty(Messages)

@@ -112,9 +112,18 @@ Public MustInherit Class ProgramTest
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Cell(r, column).Value.ToString()).ToArray()
     End Function
 
-    ''' <summary>Sets a grid cell as typing into it would.</summary>
+    ''' <summary>
+    ''' Types a value into a grid cell and leaves the cell in edit mode, as a user who clicks Save
+    ''' next would; a check box cell takes the value at once.
+    ''' </summary>
     Protected Shared Sub Edit(grid As DataGridView, row As Integer, column As String, value As Object)
-        Cell(grid.Rows(row), column).Value = value
+        grid.CurrentCell = Cell(grid.Rows(row), column)
+        If TypeOf grid.CurrentCell Is DataGridViewCheckBoxCell Then
+            grid.CurrentCell.Value = value
+        Else
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = CStr(value)
+        End If
     End Sub
 
     Private Shared Function Cell(row As DataGridViewRow, column As String) As DataGridViewCell

@@ -17,10 +17,10 @@ Public Class ServicesTests
         Assert.Equal({"Site"}, Shown(grid, "Service"))
         form.QuickSearchText.Text = ""
         Answering(Sub()
-                      Edit(grid, 1, "Finished", True)
-                      Edit(grid, 1, "Service", "Web site")
                       SelectRow(grid, 0)
                       form.BindingNavigatorDeleteItem.PerformClick()
+                      Edit(grid, 0, "Finished", True)
+                      Edit(grid, 0, "Service", "Web site")
                       form.ServicesTableBindingNavigatorSaveItem.PerformClick()
                   End Sub)
         Assert.Empty(Messages)
