@@ -242,6 +242,7 @@ Partial Class Customers
         '
         'CustomersTableDataGridView
         '
+        Me.CustomersTableDataGridView.AllowUserToAddRows = False
         Me.CustomersTableDataGridView.AutoGenerateColumns = False
         Me.CustomersTableDataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(65, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(75, Byte), Integer))
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter

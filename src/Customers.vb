@@ -14,21 +14,15 @@ Public Class Customers
     End Sub
 
     Private Sub Customers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Under Mono a grid that shows its new row loses the rows that fill its empty list, so
-        ' the new row is hidden while the list fills.
-        CustomersTableDataGridView.AllowUserToAddRows = False
         Try
             Me.CustomersTableTableAdapter.Fill(Me.ViralDataSet.CustomersTable)
 
         Catch ex As Exception
             Main.Errormsg(ex, sender)
         End Try
-        CustomersTableDataGridView.AllowUserToAddRows = True
     End Sub
 
     Private Sub QuickSearchText_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles QuickSearchText.TextChanged, QuickSearchCombo.TextChanged
-        ' As in Load: a filter can take the list from empty to full.
-        CustomersTableDataGridView.AllowUserToAddRows = False
         Try
             Dim Source As String
             ' Both boxes raise this handler, so changing the field re-filters at once; either box
@@ -56,7 +50,6 @@ Public Class Customers
             ' error.
             Me.CustomersTableBindingSource.RemoveFilter()
         End Try
-        CustomersTableDataGridView.AllowUserToAddRows = True
     End Sub
 
 
@@ -80,6 +73,23 @@ Public Class Customers
         If e.KeyCode = Keys.F1 Then
             ' F1 goes through the button so both share one path.
             ServicesButton.PerformClick()
+        End If
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' Runs before the navigator deletes the row: Mono's grid keeps its current cell on a last
+        ' row deleted while a cell of it is edited, and fails on its next move.
+        CustomersTableDataGridView.EndEdit()
+    End Sub
+
+    Private Sub CustomersTableBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles CustomersTableBindingSource.ListChanged
+        ' Mono announces a row added with Add new again when the row is committed, and its grid
+        ' then shows a blank row past the list's end that takes typing into the row above it; the
+        ' grid is laid anew from the list once the announcement has been handled.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            BeginInvoke(Sub()
+                            If CustomersTableDataGridView.RowCount > CustomersTableBindingSource.Count Then CustomersTableBindingSource.ResetBindings(False)
+                        End Sub)
         End If
     End Sub
 

@@ -176,6 +176,7 @@ Partial Class Employees
         '
         'EmployeesTableDataGridView
         '
+        Me.EmployeesTableDataGridView.AllowUserToAddRows = False
         Me.EmployeesTableDataGridView.AutoGenerateColumns = False
         Me.EmployeesTableDataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(246, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(230, Byte), Integer))
         DataGridViewCellStyle16.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter

@@ -15,15 +15,11 @@ Public Class Employees
     End Sub
 
     Private Sub Employees_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Under Mono a grid that shows its new row loses the rows that fill its empty list, so
-        ' the new row is hidden while the list fills.
-        EmployeesTableDataGridView.AllowUserToAddRows = False
         Try
             Me.EmployeesTableTableAdapter.Fill(Me.ViralDataSet.EmployeesTable)
         Catch ex As Exception
             Main.Errormsg(ex, sender)
         End Try
-        EmployeesTableDataGridView.AllowUserToAddRows = True
     End Sub
 
     ''' <summary>
@@ -31,8 +27,6 @@ Public Class Employees
     ''' typed.
     ''' </summary>
     Private Sub QuickSearchText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuickSearchText.TextChanged, QuickSearchCombo.TextChanged
-        ' As in Load: a filter can take the list from empty to full.
-        EmployeesTableDataGridView.AllowUserToAddRows = False
         Try
             If QuickSearchText.Text <> "" And QuickSearchCombo.Text <> "" Then 'makes sure it won't filter unless it has search phrase
                 Dim searchstring = Replace(QuickSearchText.Text, "'", "''") 'prevents errors destroying filter string terminator char
@@ -55,7 +49,6 @@ Public Class Employees
             ' instead.
             Me.EmployeesTableBindingSource.RemoveFilter()
         End Try
-        EmployeesTableDataGridView.AllowUserToAddRows = True
     End Sub
 
     Private Sub PaymentsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaymentsButton.Click
@@ -73,5 +66,22 @@ Public Class Employees
         Catch ex As Exception
             Main.Errormsg(ex, sender)
         End Try
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' Runs before the navigator deletes the row: Mono's grid keeps its current cell on a last
+        ' row deleted while a cell of it is edited, and fails on its next move.
+        EmployeesTableDataGridView.EndEdit()
+    End Sub
+
+    Private Sub EmployeesTableBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles EmployeesTableBindingSource.ListChanged
+        ' Mono announces a row added with Add new again when the row is committed, and its grid
+        ' then shows a blank row past the list's end that takes typing into the row above it; the
+        ' grid is laid anew from the list once the announcement has been handled.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            BeginInvoke(Sub()
+                            If EmployeesTableDataGridView.RowCount > EmployeesTableBindingSource.Count Then EmployeesTableBindingSource.ResetBindings(False)
+                        End Sub)
+        End If
     End Sub
 End Class
