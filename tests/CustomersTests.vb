@@ -29,26 +29,7 @@ Public Class CustomersTests
     Public Sub RowsAddedIntoAnEmptyListAndTheLastRowDeletedAreStoredWithNoBlankRow()
         ClickOnMain("CustomersButton")
         Dim form As Global.Viral.Customers = Forms.Customers
-        Dim grid As DataGridView = form.CustomersTableDataGridView
-        Answering(Sub()
-                      For Each name In {"Ann", "Bob"}
-                          form.BindingNavigatorAddNewItem.PerformClick()
-                          Edit(grid, grid.Rows.Count - 1, "Name", name)
-                          form.CustomersTableBindingNavigatorSaveItem.PerformClick()
-                      Next
-                  End Sub)
-        Assert.Equal({"1|Ann", "2|Bob"}, Stored("SELECT ID, Name FROM CustomersTable ORDER BY ID"))
-        ' As the program's message loop would, after the Save click.
-        Application.DoEvents()
-        Assert.Equal({"Ann", "Bob"}, Shown(grid, "Name"))
-        Answering(Sub()
-                      Edit(grid, 1, "Name", "Bo")
-                      form.BindingNavigatorDeleteItem.PerformClick()
-                      SelectRow(grid, 0)
-                      form.CustomersTableBindingNavigatorSaveItem.PerformClick()
-                  End Sub)
-        Assert.Empty(Messages)
-        Assert.Equal({"1|Ann"}, Stored("SELECT ID, Name FROM CustomersTable ORDER BY ID"))
+        AddTwoRowsThenDeleteTheLastOne(form.CustomersTableDataGridView, form.CustomersTableBindingNavigator, form.CustomersTableBindingNavigatorSaveItem, "CustomersTable")
     End Sub
 
     <Fact>

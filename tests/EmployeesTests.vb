@@ -29,26 +29,7 @@ Public Class EmployeesTests
     Public Sub RowsAddedIntoAnEmptyListAndTheLastRowDeletedAreStoredWithNoBlankRow()
         ClickOnMain("EmployeesButton")
         Dim form As Global.Viral.Employees = Forms.Employees
-        Dim grid As DataGridView = form.EmployeesTableDataGridView
-        Answering(Sub()
-                      For Each name In {"Ann", "Bob"}
-                          form.BindingNavigatorAddNewItem.PerformClick()
-                          Edit(grid, grid.Rows.Count - 1, "Name", name)
-                          form.EmployeesTableBindingNavigatorSaveItem.PerformClick()
-                      Next
-                  End Sub)
-        Assert.Equal({"1|Ann", "2|Bob"}, Stored("SELECT ID, Name FROM EmployeesTable ORDER BY ID"))
-        ' As the program's message loop would, after the Save click.
-        Application.DoEvents()
-        Assert.Equal({"Ann", "Bob"}, Shown(grid, "Name"))
-        Answering(Sub()
-                      Edit(grid, 1, "Name", "Bo")
-                      form.BindingNavigatorDeleteItem.PerformClick()
-                      SelectRow(grid, 0)
-                      form.EmployeesTableBindingNavigatorSaveItem.PerformClick()
-                  End Sub)
-        Assert.Empty(Messages)
-        Assert.Equal({"1|Ann"}, Stored("SELECT ID, Name FROM EmployeesTable ORDER BY ID"))
+        AddTwoRowsThenDeleteTheLastOne(form.EmployeesTableDataGridView, form.EmployeesTableBindingNavigator, form.EmployeesTableBindingNavigatorSaveItem, "EmployeesTable")
     End Sub
 
     <Fact>

@@ -97,6 +97,33 @@ Public MustInherit Class ProgramTest
                   End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Adds Ann, then Bob, with the navigator's Add new into an open list that is empty, saving each,
+    ''' then deletes Bob while his name is being typed, clicks Ann and saves; checks the grid and the
+    ''' stored names on the way.
+    ''' </summary>
+    Protected Sub AddTwoRowsThenDeleteTheLastOne(grid As DataGridView, navigator As BindingNavigator, save As ToolStripItem, table As String)
+        Answering(Sub()
+                      For Each name In {"Ann", "Bob"}
+                          navigator.AddNewItem.PerformClick()
+                          Edit(grid, grid.Rows.Count - 1, "Name", name)
+                          save.PerformClick()
+                      Next
+                  End Sub)
+        Assert.Equal({"1|Ann", "2|Bob"}, Stored("SELECT ID, Name FROM " & table & " ORDER BY ID"))
+        ' As the program's message loop would, after the Save click.
+        Application.DoEvents()
+        Assert.Equal({"Ann", "Bob"}, Shown(grid, "Name"))
+        Answering(Sub()
+                      Edit(grid, 1, "Name", "Bo")
+                      navigator.DeleteItem.PerformClick()
+                      SelectRow(grid, 0)
+                      save.PerformClick()
+                  End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal({"1|Ann"}, Stored("SELECT ID, Name FROM " & table & " ORDER BY ID"))
+    End Sub
+
     ''' <summary>Raises an event on a control as the keyboard would, through its On... method.</summary>
     Protected Shared Sub Raise(control As Control, onEvent As String, e As EventArgs)
         GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
