@@ -50,4 +50,26 @@ Public Class EmployeeFees
 
     End Sub
 
+    Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' Runs before the navigator deletes the row: Mono's grid keeps its current cell on a last
+        ' row deleted while a cell of it is edited, and fails on its next move.
+        FeesTableDataGridView.EndEdit()
+    End Sub
+
+    Private Sub FeesTableBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles FeesTableBindingSource.ListChanged
+        Try
+            Dim cost As Decimal = 0
+
+            ' Sums the grid's rows, so an active search filter also narrows the total. A blank
+            ' Cost gives Val 0.
+            For index As Integer = 0 To FeesTableDataGridView.Rows.Count - 1 Step 1
+                cost += Val(FeesTableDataGridView.Rows(index).Cells(DataGridViewTextBoxColumn5.Name).Value.ToString)
+            Next
+
+            TotalCostLabel.Text = "Total Fees: " & cost.ToString("N2")
+        Catch ex As Exception
+            TotalCostLabel.Text = "Total Fees: 0"
+        End Try
+    End Sub
+
 End Class

@@ -39,6 +39,7 @@ Public Class FeesAdd
     End Sub
     Private Sub clearall()
         Me.TechniqueText.Text = ""
+        Me.TasksSummaryText.Text = ""
         Me.DOPpicker.Value = DateTime.Now
         Me.TotalCostText.Text = "0"
         Me.NotesText.Text = ""

@@ -70,4 +70,10 @@ Public Class ServicesFees
         End Try
     End Sub
 
+    Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' Runs before the navigator deletes the row: Mono's grid keeps its current cell on a last
+        ' row deleted while a cell of it is edited, and fails on its next move.
+        ServiceCostTableDataGridView.EndEdit()
+    End Sub
+
 End Class

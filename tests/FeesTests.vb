@@ -5,24 +5,27 @@ Public Class FeesTests
     <Fact>
     Public Sub FeesShowTheirEmployeesNameSearchFiltersAndSaveWritesEditsAndDeletes()
         Dim ann As Integer = Seed("EmployeesTable", "Name", "Ann")
-        Seed("FeesTable", "Employee_ID,Tasks_Summary,Cost", ann, "Logo", 50D)
+        Seed("FeesTable", "Employee_ID,Tasks_Summary,Cost", ann, "Logo", 50.5D)
         Seed("FeesTable", "Employee_ID,Tasks_Summary,Cost", Seed("EmployeesTable", "Name", "Bob"), "Site", 80D)
         ClickOnMain("FeesButton")
         Dim form As Global.Viral.EmployeeFees = Forms.EmployeeFees
         Dim grid As DataGridView = form.FeesTableDataGridView
         Assert.Equal({"Ann", "Bob"}, Shown(grid, "Name"))
+        Assert.Equal("Total Fees: 130.50", form.TotalCostLabel.Text)
         form.QuickSearchCombo.Text = "Tasks Summary"
         form.QuickSearchText.Text = "sit"
         Assert.Equal({"Bob"}, Shown(grid, "Name"))
+        Assert.Equal("Total Fees: 80.00", form.TotalCostLabel.Text)
         form.QuickSearchText.Text = ""
         Answering(Sub()
-                      SelectRow(grid, 1)
+                      Edit(grid, 1, "Tasks_Summary", "zz")
                       form.BindingNavigatorDeleteItem.PerformClick()
+                      SelectRow(grid, 0)
                       Edit(grid, 0, "Technique", "Cash")
                       form.FeesTableBindingNavigatorSaveItem.PerformClick()
                   End Sub)
         Assert.Empty(Messages)
-        Assert.Equal({ann & "|Logo|50|Cash"}, Stored("SELECT Employee_ID, Tasks_Summary, Cost, Technique FROM FeesTable"))
+        Assert.Equal({ann & "|Logo|50.5|Cash"}, Stored("SELECT Employee_ID, Tasks_Summary, Cost, Technique FROM FeesTable"))
     End Sub
 
     <Fact>
@@ -48,6 +51,7 @@ Public Class FeesTests
                      Stored("SELECT Employee_ID, date(Date_Of_Payment), Tasks_Summary, Cost, Technique, Notes FROM FeesTable"))
         Assert.Equal({"O'Neil's logo"}, Shown(Forms.EmployeeFees.FeesTableDataGridView, "Tasks_Summary"))
         Assert.False(dialog.Visible)
+        Assert.Equal("", dialog.TasksSummaryText.Text)
     End Sub
 
     <Fact>

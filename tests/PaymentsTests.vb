@@ -18,8 +18,9 @@ Public Class PaymentsTests
         form.QuickSearchText.Text = ""
         Assert.Equal("Total Cost: 350.00", form.TotalCostLabel.Text)
         Answering(Sub()
-                      SelectRow(grid, 1)
+                      Edit(grid, 1, "Notes", "zz")
                       form.BindingNavigatorDeleteItem.PerformClick()
+                      SelectRow(grid, 0)
                       Edit(grid, 0, "Notes", "Late")
                       form.ServiceCostTableBindingNavigatorSaveItem.PerformClick()
                   End Sub)

@@ -5,9 +5,8 @@ Public Class ServicesTests
     <Fact>
     Public Sub ServicesShowTheirCustomersNameAndSaveWritesEditsAndDeletes()
         Dim ann As Integer = Seed("CustomersTable", "Name", "Ann")
-        Dim bob As Integer = Seed("CustomersTable", "Name", "Bob")
         Seed("ServicesTable", "Cust_ID,Service,Description", ann, "Logo", "Red")
-        Seed("ServicesTable", "Cust_ID,Service,Description", bob, "Site", "Blue")
+        Seed("ServicesTable", "Cust_ID,Service,Description", Seed("CustomersTable", "Name", "Bob"), "Site", "Blue")
         ClickOnMain("ServicesButton")
         Dim form As Global.Viral.CustomerServices = Forms.CustomerServices
         Dim grid As DataGridView = form.ServicesTableDataGridView
@@ -17,14 +16,15 @@ Public Class ServicesTests
         Assert.Equal({"Site"}, Shown(grid, "Service"))
         form.QuickSearchText.Text = ""
         Answering(Sub()
-                      SelectRow(grid, 0)
+                      Edit(grid, 1, "Description", "zz")
                       form.BindingNavigatorDeleteItem.PerformClick()
+                      SelectRow(grid, 0)
                       Edit(grid, 0, "Finished", True)
                       Edit(grid, 0, "Service", "Web site")
                       form.ServicesTableBindingNavigatorSaveItem.PerformClick()
                   End Sub)
         Assert.Empty(Messages)
-        Assert.Equal({bob & "|Web site|True"}, Stored("SELECT Cust_ID, Service, Finished FROM ServicesTable"))
+        Assert.Equal({ann & "|Web site|True"}, Stored("SELECT Cust_ID, Service, Finished FROM ServicesTable"))
     End Sub
 
     <Fact>
