@@ -37,7 +37,8 @@ Public Class CustomerServices
 
                 ' Single quotes are doubled so a quote in the search text stays inside the
                 ' filter's string literal, e.g. O'Neil becomes O''Neil.
-                Dim quicksearchfix As String = Replace(QuickSearchText.Text, "'", "''")
+                ' [, * and % are bracketed so the like pattern takes them as typed.
+                Dim quicksearchfix As String = Replace(Replace(Replace(Replace(QuickSearchText.Text, "[", "[[]"), "*", "[*]"), "%", "[%]"), "'", "''")
 
                 If QuickSearchCombo.Text = "Name" Then
                     ServicesTableBindingSource.Filter = "Name like '%" & quicksearchfix & "%'"

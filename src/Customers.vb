@@ -30,7 +30,8 @@ Public Class Customers
             If Not QuickSearchText.Text = "" And Not QuickSearchCombo.Text = "" Then
                 ' Single quotes are doubled so a quote typed in the search box stays inside the
                 ' filter's string literal.
-                Source = Replace(QuickSearchText.Text, "'", "''")
+                ' [, * and % are bracketed so the like pattern takes them as typed.
+                Source = Replace(Replace(Replace(Replace(QuickSearchText.Text, "[", "[[]"), "*", "[*]"), "%", "[%]"), "'", "''")
                 If QuickSearchCombo.Text = "Name" Then
                     Me.CustomersTableBindingSource.Filter = "Name like '%" + Source + "%'"
                 ElseIf QuickSearchCombo.Text = "Mob Num" Then

@@ -20,7 +20,8 @@ Public Class EmployeeFees
             If QuickSearchText.Text <> "" And QuickSearchCombo.Text <> "" Then
                 ' Apostrophes are doubled so typed text can't close the quoted literal inside the
                 ' filter expression.
-                Dim st As String = Replace(QuickSearchText.Text, "'", "''")
+                ' [, * and % are bracketed so the like pattern takes them as typed.
+                Dim st As String = Replace(Replace(Replace(Replace(QuickSearchText.Text, "[", "[[]"), "*", "[*]"), "%", "[%]"), "'", "''")
                 If QuickSearchCombo.Text = "Name" Then
                     FeesTableBindingSource.Filter = "Name like '%" + st + "%'"
                 ElseIf QuickSearchCombo.Text = "Tasks Summary" Then

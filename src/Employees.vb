@@ -29,7 +29,7 @@ Public Class Employees
     Private Sub QuickSearchText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuickSearchText.TextChanged, QuickSearchCombo.TextChanged
         Try
             If QuickSearchText.Text <> "" And QuickSearchCombo.Text <> "" Then 'makes sure it won't filter unless it has search phrase
-                Dim searchstring = Replace(QuickSearchText.Text, "'", "''") 'prevents errors destroying filter string terminator char
+                Dim searchstring = Replace(Replace(Replace(Replace(QuickSearchText.Text, "[", "[[]"), "*", "[*]"), "%", "[%]"), "'", "''") 'prevents errors destroying filter string terminator char
                 If QuickSearchCombo.Text = "Name" Then
                     Me.EmployeesTableBindingSource.Filter = "Name like '%" & searchstring & "%'"
                 ElseIf QuickSearchCombo.Text = "Mob Num" Then

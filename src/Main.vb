@@ -24,6 +24,7 @@ Public Class Main
             Dim g As Graphics = Graphics.FromImage(screenshot_image)
 
             g.CopyFromScreen(Me.Bounds.X, Me.Bounds.Y, 0, 0, Me.Bounds.Size, CopyPixelOperation.SourceCopy)
+            g.Dispose()
 
             If Not My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\Errors\") Then
                 IO.Directory.CreateDirectory(Application.StartupPath & "\Errors\")
@@ -33,6 +34,7 @@ Public Class Main
             ' stamp, so each image can be matched to its log line.
             ' Native code saves the image, so the path takes the system's own separator.
             screenshot_image.Save(Path.Combine(Application.StartupPath, "Errors", DateTime.Now.ToString("dd-MM-yyyy hh;mm;ss") & ".jpeg"), ImageFormat.Jpeg)
+            screenshot_image.Dispose()
 
         Catch ex As Exception
 

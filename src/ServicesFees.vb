@@ -22,7 +22,8 @@ Public Class ServicesFees
             If QuickSearchText.Text <> "" And QuickSearchCombo.Text <> "" Then
                 ' Doubling single quotes keeps the typed text inside the quoted filter literal;
                 ' the % on both sides matches it anywhere in the field.
-                Dim safesearchtext As String = Replace(QuickSearchText.Text, "'", "''")
+                ' [, * and % are bracketed so the like pattern takes them as typed.
+                Dim safesearchtext As String = Replace(Replace(Replace(Replace(QuickSearchText.Text, "[", "[[]"), "*", "[*]"), "%", "[%]"), "'", "''")
                 If QuickSearchCombo.Text = "Technique" Then
                     ServiceCostTableBindingSource.Filter = "Technique like '%" & safesearchtext & "%'"
                 ElseIf QuickSearchCombo.Text = "Notes" Then

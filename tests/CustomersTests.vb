@@ -55,15 +55,15 @@ Public Class CustomersTests
     End Sub
 
     <Fact>
-    Public Sub QuickSearchThatTheFilterCannotParseShowsEveryRow()
+    Public Sub QuickSearchMatchesABracketAsTyped()
         Seed("CustomersTable", "Name", "Ann")
-        Seed("CustomersTable", "Name", "Bob")
+        Seed("CustomersTable", "Name", "A[1]")
         ClickOnMain("CustomersButton")
         Dim form As Global.Viral.Customers = Forms.Customers
         form.QuickSearchCombo.Text = "Name"
         form.QuickSearchText.Text = "A"
         form.QuickSearchText.Text = "A["
-        Assert.Equal({"Ann", "Bob"}, Shown(form.CustomersTableDataGridView, "Name"))
+        Assert.Equal({"A[1]"}, Shown(form.CustomersTableDataGridView, "Name"))
     End Sub
 
     <Fact>
