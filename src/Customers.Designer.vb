@@ -52,7 +52,7 @@ Partial Class Customers
         Me.ServicesButton = New System.Windows.Forms.ToolStripButton()
         Me.CustomersTableDataGridView = New System.Windows.Forms.DataGridView()
         Me.CustomerNameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.CustomerMobNameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CustomerMobNumColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CustomerAddressColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CustomerNationalIDColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CustomerNotesColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -254,7 +254,7 @@ Partial Class Customers
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.CustomersTableDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.CustomersTableDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.CustomersTableDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CustomerNameColumn, Me.CustomerMobNameColumn, Me.CustomerAddressColumn, Me.CustomerNationalIDColumn, Me.CustomerNotesColumn, Me.CustomerIDColumn})
+        Me.CustomersTableDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CustomerNameColumn, Me.CustomerMobNumColumn, Me.CustomerAddressColumn, Me.CustomerNationalIDColumn, Me.CustomerNotesColumn, Me.CustomerIDColumn})
         Me.CustomersTableDataGridView.DataSource = Me.CustomersTableBindingSource
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
@@ -279,12 +279,12 @@ Partial Class Customers
         Me.CustomerNameColumn.Name = "CustomerNameColumn"
         Me.CustomerNameColumn.Width = 200
         '
-        'CustomerMobNameColumn
+        'CustomerMobNumColumn
         '
-        Me.CustomerMobNameColumn.DataPropertyName = "Mob_Num"
-        Me.CustomerMobNameColumn.HeaderText = "Mob Num"
-        Me.CustomerMobNameColumn.Name = "CustomerMobNameColumn"
-        Me.CustomerMobNameColumn.Width = 150
+        Me.CustomerMobNumColumn.DataPropertyName = "Mob_Num"
+        Me.CustomerMobNumColumn.HeaderText = "Mob Num"
+        Me.CustomerMobNumColumn.Name = "CustomerMobNumColumn"
+        Me.CustomerMobNumColumn.Width = 150
         '
         'CustomerAddressColumn
         '
@@ -361,7 +361,7 @@ Partial Class Customers
     Friend WithEvents QuickSearchCombo As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ServicesButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents CustomerNameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents CustomerMobNameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomerMobNumColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CustomerAddressColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CustomerNationalIDColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CustomerNotesColumn As System.Windows.Forms.DataGridViewTextBoxColumn
