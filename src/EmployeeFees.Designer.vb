@@ -46,14 +46,14 @@ Partial Class EmployeeFees
         Me.QuickSearchCombo = New System.Windows.Forms.ToolStripComboBox()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.FeesTableDataGridView = New System.Windows.Forms.DataGridView()
-        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FeesNameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FeesDOPColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FeesTasksSummaryColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FeesCostColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FeesTechniqueColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FeesNotesColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FeesIDColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FeesEmployeeIDColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.TotalCostLabel = New System.Windows.Forms.ToolStripStatusLabel()
         Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
@@ -196,7 +196,7 @@ Partial Class EmployeeFees
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.FeesTableDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.FeesTableDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.FeesTableDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})
+        Me.FeesTableDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.FeesNameColumn, Me.FeesDOPColumn, Me.FeesTasksSummaryColumn, Me.FeesCostColumn, Me.FeesTechniqueColumn, Me.FeesNotesColumn, Me.FeesIDColumn, Me.FeesEmployeeIDColumn})
         Me.FeesTableDataGridView.DataSource = Me.FeesTableBindingSource
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
@@ -212,66 +212,66 @@ Partial Class EmployeeFees
         Me.FeesTableDataGridView.Size = New System.Drawing.Size(906, 434)
         Me.FeesTableDataGridView.TabIndex = 1
         '
-        'DataGridViewTextBoxColumn8
+        'FeesNameColumn
         '
-        Me.DataGridViewTextBoxColumn8.DataPropertyName = "Name"
-        Me.DataGridViewTextBoxColumn8.HeaderText = "Name"
-        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
-        Me.DataGridViewTextBoxColumn8.ReadOnly = True
+        Me.FeesNameColumn.DataPropertyName = "Name"
+        Me.FeesNameColumn.HeaderText = "Name"
+        Me.FeesNameColumn.Name = "FeesNameColumn"
+        Me.FeesNameColumn.ReadOnly = True
         '
-        'DataGridViewTextBoxColumn3
+        'FeesDOPColumn
         '
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Date_Of_Payment"
+        Me.FeesDOPColumn.DataPropertyName = "Date_Of_Payment"
         DataGridViewCellStyle3.Format = "d"
-        Me.DataGridViewTextBoxColumn3.DefaultCellStyle = DataGridViewCellStyle3
-        Me.DataGridViewTextBoxColumn3.HeaderText = "Date of payment"
-        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
-        Me.DataGridViewTextBoxColumn3.Width = 150
+        Me.FeesDOPColumn.DefaultCellStyle = DataGridViewCellStyle3
+        Me.FeesDOPColumn.HeaderText = "Date of payment"
+        Me.FeesDOPColumn.Name = "FeesDOPColumn"
+        Me.FeesDOPColumn.Width = 150
         '
-        'DataGridViewTextBoxColumn4
+        'FeesTasksSummaryColumn
         '
-        Me.DataGridViewTextBoxColumn4.DataPropertyName = "Tasks_Summary"
+        Me.FeesTasksSummaryColumn.DataPropertyName = "Tasks_Summary"
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
-        Me.DataGridViewTextBoxColumn4.DefaultCellStyle = DataGridViewCellStyle4
-        Me.DataGridViewTextBoxColumn4.HeaderText = "Tasks Summary"
-        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
-        Me.DataGridViewTextBoxColumn4.Width = 200
+        Me.FeesTasksSummaryColumn.DefaultCellStyle = DataGridViewCellStyle4
+        Me.FeesTasksSummaryColumn.HeaderText = "Tasks Summary"
+        Me.FeesTasksSummaryColumn.Name = "FeesTasksSummaryColumn"
+        Me.FeesTasksSummaryColumn.Width = 200
         '
-        'DataGridViewTextBoxColumn5
+        'FeesCostColumn
         '
-        Me.DataGridViewTextBoxColumn5.DataPropertyName = "Cost"
+        Me.FeesCostColumn.DataPropertyName = "Cost"
         DataGridViewCellStyle5.Format = "N2"
-        Me.DataGridViewTextBoxColumn5.DefaultCellStyle = DataGridViewCellStyle5
-        Me.DataGridViewTextBoxColumn5.HeaderText = "Cost"
-        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.FeesCostColumn.DefaultCellStyle = DataGridViewCellStyle5
+        Me.FeesCostColumn.HeaderText = "Cost"
+        Me.FeesCostColumn.Name = "FeesCostColumn"
         '
-        'DataGridViewTextBoxColumn6
+        'FeesTechniqueColumn
         '
-        Me.DataGridViewTextBoxColumn6.DataPropertyName = "Technique"
-        Me.DataGridViewTextBoxColumn6.HeaderText = "Technique"
-        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.FeesTechniqueColumn.DataPropertyName = "Technique"
+        Me.FeesTechniqueColumn.HeaderText = "Technique"
+        Me.FeesTechniqueColumn.Name = "FeesTechniqueColumn"
         '
-        'DataGridViewTextBoxColumn7
+        'FeesNotesColumn
         '
-        Me.DataGridViewTextBoxColumn7.DataPropertyName = "Notes"
-        Me.DataGridViewTextBoxColumn7.HeaderText = "Notes"
-        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
-        Me.DataGridViewTextBoxColumn7.Width = 200
+        Me.FeesNotesColumn.DataPropertyName = "Notes"
+        Me.FeesNotesColumn.HeaderText = "Notes"
+        Me.FeesNotesColumn.Name = "FeesNotesColumn"
+        Me.FeesNotesColumn.Width = 200
         '
-        'DataGridViewTextBoxColumn1
+        'FeesIDColumn
         '
-        Me.DataGridViewTextBoxColumn1.DataPropertyName = "ID"
-        Me.DataGridViewTextBoxColumn1.HeaderText = "ID"
-        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
-        Me.DataGridViewTextBoxColumn1.ReadOnly = True
-        Me.DataGridViewTextBoxColumn1.Visible = False
+        Me.FeesIDColumn.DataPropertyName = "ID"
+        Me.FeesIDColumn.HeaderText = "ID"
+        Me.FeesIDColumn.Name = "FeesIDColumn"
+        Me.FeesIDColumn.ReadOnly = True
+        Me.FeesIDColumn.Visible = False
         '
-        'DataGridViewTextBoxColumn2
+        'FeesEmployeeIDColumn
         '
-        Me.DataGridViewTextBoxColumn2.DataPropertyName = "Employee_ID"
-        Me.DataGridViewTextBoxColumn2.HeaderText = "Employee_ID"
-        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
-        Me.DataGridViewTextBoxColumn2.Visible = False
+        Me.FeesEmployeeIDColumn.DataPropertyName = "Employee_ID"
+        Me.FeesEmployeeIDColumn.HeaderText = "Employee_ID"
+        Me.FeesEmployeeIDColumn.Name = "FeesEmployeeIDColumn"
+        Me.FeesEmployeeIDColumn.Visible = False
         '
         'StatusStrip1
         '
@@ -403,14 +403,14 @@ Partial Class EmployeeFees
     Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents FeesTableBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents FeesTableDataGridView As System.Windows.Forms.DataGridView
-    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FeesNameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FeesDOPColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FeesTasksSummaryColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FeesCostColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FeesTechniqueColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FeesNotesColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FeesIDColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FeesEmployeeIDColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents TotalCostLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator

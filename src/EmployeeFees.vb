@@ -64,7 +64,7 @@ Public Class EmployeeFees
             ' Sums the grid's rows, so an active search filter also narrows the total. A blank
             ' Cost gives Val 0.
             For index As Integer = 0 To FeesTableDataGridView.Rows.Count - 1 Step 1
-                cost += Val(FeesTableDataGridView.Rows(index).Cells(DataGridViewTextBoxColumn5.Name).Value.ToString)
+                cost += Val(FeesTableDataGridView.Rows(index).Cells(FeesCostColumn.Name).Value.ToString)
             Next
 
             TotalCostLabel.Text = "Total Fees: " & cost.ToString("N2")

@@ -58,9 +58,9 @@ Partial Class ServicesFees
         Me.ServiceCostTechniqueColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ServiceCostCostColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ServiceCostNotesColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewCustIDColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ServiceCostCustIDColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ServiceCostIDColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewServiceIDColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ServiceCostServiceIDColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.TotalCostLabel = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
@@ -254,7 +254,7 @@ Partial Class ServicesFees
         DataGridViewCellStyle8.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.ServiceCostTableDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle8
         Me.ServiceCostTableDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.ServiceCostTableDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ServiceCostNameColumn, Me.ServiceCostServiceColumn, Me.ServiceCostDOPColumn, Me.ServiceCostTechniqueColumn, Me.ServiceCostCostColumn, Me.ServiceCostNotesColumn, Me.DataGridViewCustIDColumn8, Me.ServiceCostIDColumn, Me.DataGridViewServiceIDColumn2})
+        Me.ServiceCostTableDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ServiceCostNameColumn, Me.ServiceCostServiceColumn, Me.ServiceCostDOPColumn, Me.ServiceCostTechniqueColumn, Me.ServiceCostCostColumn, Me.ServiceCostNotesColumn, Me.ServiceCostCustIDColumn, Me.ServiceCostIDColumn, Me.ServiceCostServiceIDColumn})
         Me.ServiceCostTableDataGridView.DataSource = Me.ServiceCostTableBindingSource
         DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle9.BackColor = System.Drawing.SystemColors.Window
@@ -318,12 +318,12 @@ Partial Class ServicesFees
         Me.ServiceCostNotesColumn.Name = "ServiceCostNotesColumn"
         Me.ServiceCostNotesColumn.Width = 200
         '
-        'DataGridViewCustIDColumn8
+        'ServiceCostCustIDColumn
         '
-        Me.DataGridViewCustIDColumn8.DataPropertyName = "Cust_ID"
-        Me.DataGridViewCustIDColumn8.HeaderText = "Cust_ID"
-        Me.DataGridViewCustIDColumn8.Name = "DataGridViewCustIDColumn8"
-        Me.DataGridViewCustIDColumn8.Visible = False
+        Me.ServiceCostCustIDColumn.DataPropertyName = "Cust_ID"
+        Me.ServiceCostCustIDColumn.HeaderText = "Cust_ID"
+        Me.ServiceCostCustIDColumn.Name = "ServiceCostCustIDColumn"
+        Me.ServiceCostCustIDColumn.Visible = False
         '
         'ServiceCostIDColumn
         '
@@ -333,12 +333,12 @@ Partial Class ServicesFees
         Me.ServiceCostIDColumn.ReadOnly = True
         Me.ServiceCostIDColumn.Visible = False
         '
-        'DataGridViewServiceIDColumn2
+        'ServiceCostServiceIDColumn
         '
-        Me.DataGridViewServiceIDColumn2.DataPropertyName = "Service_ID"
-        Me.DataGridViewServiceIDColumn2.HeaderText = "Service_ID"
-        Me.DataGridViewServiceIDColumn2.Name = "DataGridViewServiceIDColumn2"
-        Me.DataGridViewServiceIDColumn2.Visible = False
+        Me.ServiceCostServiceIDColumn.DataPropertyName = "Service_ID"
+        Me.ServiceCostServiceIDColumn.HeaderText = "Service_ID"
+        Me.ServiceCostServiceIDColumn.Name = "ServiceCostServiceIDColumn"
+        Me.ServiceCostServiceIDColumn.Visible = False
         '
         'StatusStrip1
         '
@@ -420,9 +420,9 @@ Partial Class ServicesFees
     Friend WithEvents ServiceCostTechniqueColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ServiceCostCostColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ServiceCostNotesColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewCustIDColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ServiceCostCustIDColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ServiceCostIDColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewServiceIDColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ServiceCostServiceIDColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents QuickSearchText As System.Windows.Forms.ToolStripTextBox
