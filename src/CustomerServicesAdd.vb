@@ -1,7 +1,7 @@
 Public Class CustomerServicesAdd
     Private Sub Add_Click(sender As Object, e As EventArgs) Handles Add.Click
-        Dim Confirmaiton As DialogResult = MessageBox.Show("Are You Sure You Want to Add This Data?", "Add", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
-        If Confirmaiton = Windows.Forms.DialogResult.Yes Then
+        Dim Confirmation As DialogResult = MessageBox.Show("Are You Sure You Want to Add This Data?", "Add", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
+        If Confirmation = Windows.Forms.DialogResult.Yes Then
             Try
                 Dim CustomerID As Integer = CustomerServices.custID
                 ' A zero ID means no customer is selected.
