@@ -17,8 +17,6 @@ Public Class Main
     Sub errorcapture()
         Try
 
-            Dim screenSize As Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
-
             Dim screenshot_image As New Bitmap(Me.Width, Me.Height, PixelFormat.Format32bppArgb)
 
             Dim g As Graphics = Graphics.FromImage(screenshot_image)
