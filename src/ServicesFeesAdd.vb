@@ -16,16 +16,16 @@ Public Class ServicesFeesAdd
 
         If ask = DialogResult.Yes Then
             Try
-                Dim ServiceID As Integer = ServicesFees.serviceid 'cust's id
+                Dim ServiceID As Integer = ServicesFees.serviceid 'service's id
                 Select Case ServiceID
-                    ' Zero means no customer is selected, so nothing is saved.
+                    ' Zero means no service is selected, so nothing is saved.
                     Case 0
                         MsgBox("Invalid ID, please select a customer first", MsgBoxStyle.Critical, "Missing Customer ID")
                     Case Else
                         ' Empty text or a second decimal point makes Decimal.Parse throw; the
                         ' Catch reports it and the dialog stays open.
                         ServicesFees.ServiceCostTableTableAdapter.Insert(ServiceID, DOPpicker.Value, TechniqueText.Text, Decimal.Parse(TotalCostText.Text), NotesText.Text)
-                        ' Refills only this customer's fee rows so the list shows the new entry.
+                        ' Refills only this service's payment rows so the list shows the new entry.
                         ServicesFees.ServiceCostTableTableAdapter.FillByID(ServicesFees.ViralDataSet.ServiceCostTable, ServiceID)
                         Me.clearall()
                         Me.Close() 'closes the form
