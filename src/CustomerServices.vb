@@ -91,4 +91,10 @@ Public Class CustomerServices
         ServicesTableDataGridView.EndEdit()
     End Sub
 
+    Private Sub ServicesTableDataGridView_MouseDown(sender As Object, e As MouseEventArgs) Handles ServicesTableDataGridView.MouseDown
+        ' Mono selects the row whose header is clicked but leaves the current row where it was.
+        Dim hit As DataGridView.HitTestInfo = ServicesTableDataGridView.HitTest(e.X, e.Y)
+        If hit.Type = DataGridViewHitTestType.RowHeader Then ServicesTableBindingSource.Position = hit.RowIndex
+    End Sub
+
 End Class

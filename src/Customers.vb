@@ -83,13 +83,23 @@ Public Class Customers
         CustomersTableDataGridView.EndEdit()
     End Sub
 
+    Private Sub CustomersTableDataGridView_MouseDown(sender As Object, e As MouseEventArgs) Handles CustomersTableDataGridView.MouseDown
+        ' Mono selects the row whose header is clicked but leaves the current row where it was.
+        Dim hit As DataGridView.HitTestInfo = CustomersTableDataGridView.HitTest(e.X, e.Y)
+        If hit.Type = DataGridViewHitTestType.RowHeader Then CustomersTableBindingSource.Position = hit.RowIndex
+    End Sub
+
     Private Sub CustomersTableBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles CustomersTableBindingSource.ListChanged
         ' Mono announces a row added with Add new again when the row is committed, and its grid
         ' then shows a blank row past the list's end that takes typing into the row above it; the
         ' grid is laid anew from the list once the announcement has been handled.
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            ' Mono's Add new leaves the current row where it was, so the row it adds, still new unlike
+            ' at its second announcement, is made current.
+            Dim added As Boolean = CType(CustomersTableBindingSource(e.NewIndex), DataRowView).IsNew
             BeginInvoke(Sub()
                             If CustomersTableDataGridView.RowCount > CustomersTableBindingSource.Count Then CustomersTableBindingSource.ResetBindings(False)
+                            If added Then CustomersTableBindingSource.Position = e.NewIndex
                         End Sub)
         End If
     End Sub

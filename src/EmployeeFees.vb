@@ -57,6 +57,12 @@ Public Class EmployeeFees
         FeesTableDataGridView.EndEdit()
     End Sub
 
+    Private Sub FeesTableDataGridView_MouseDown(sender As Object, e As MouseEventArgs) Handles FeesTableDataGridView.MouseDown
+        ' Mono selects the row whose header is clicked but leaves the current row where it was.
+        Dim hit As DataGridView.HitTestInfo = FeesTableDataGridView.HitTest(e.X, e.Y)
+        If hit.Type = DataGridViewHitTestType.RowHeader Then FeesTableBindingSource.Position = hit.RowIndex
+    End Sub
+
     Private Sub FeesTableBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles FeesTableBindingSource.ListChanged
         Try
             Dim cost As Decimal = 0

@@ -74,13 +74,23 @@ Public Class Employees
         EmployeesTableDataGridView.EndEdit()
     End Sub
 
+    Private Sub EmployeesTableDataGridView_MouseDown(sender As Object, e As MouseEventArgs) Handles EmployeesTableDataGridView.MouseDown
+        ' Mono selects the row whose header is clicked but leaves the current row where it was.
+        Dim hit As DataGridView.HitTestInfo = EmployeesTableDataGridView.HitTest(e.X, e.Y)
+        If hit.Type = DataGridViewHitTestType.RowHeader Then EmployeesTableBindingSource.Position = hit.RowIndex
+    End Sub
+
     Private Sub EmployeesTableBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles EmployeesTableBindingSource.ListChanged
         ' Mono announces a row added with Add new again when the row is committed, and its grid
         ' then shows a blank row past the list's end that takes typing into the row above it; the
         ' grid is laid anew from the list once the announcement has been handled.
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            ' Mono's Add new leaves the current row where it was, so the row it adds, still new unlike
+            ' at its second announcement, is made current.
+            Dim added As Boolean = CType(EmployeesTableBindingSource(e.NewIndex), DataRowView).IsNew
             BeginInvoke(Sub()
                             If EmployeesTableDataGridView.RowCount > EmployeesTableBindingSource.Count Then EmployeesTableBindingSource.ResetBindings(False)
+                            If added Then EmployeesTableBindingSource.Position = e.NewIndex
                         End Sub)
         End If
     End Sub

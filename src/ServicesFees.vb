@@ -77,4 +77,10 @@ Public Class ServicesFees
         ServiceCostTableDataGridView.EndEdit()
     End Sub
 
+    Private Sub ServiceCostTableDataGridView_MouseDown(sender As Object, e As MouseEventArgs) Handles ServiceCostTableDataGridView.MouseDown
+        ' Mono selects the row whose header is clicked but leaves the current row where it was.
+        Dim hit As DataGridView.HitTestInfo = ServiceCostTableDataGridView.HitTest(e.X, e.Y)
+        If hit.Type = DataGridViewHitTestType.RowHeader Then ServiceCostTableBindingSource.Position = hit.RowIndex
+    End Sub
+
 End Class

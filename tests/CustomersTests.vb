@@ -16,8 +16,9 @@ Public Class CustomersTests
                       SelectRow(grid, 1)
                       form.BindingNavigatorDeleteItem.PerformClick()
                       form.BindingNavigatorAddNewItem.PerformClick()
-                      SelectRow(grid, 2)
-                      Edit(grid, 2, "Name", "Bob")
+                      ' As the program's message loop would, after the click; then Bob is typed.
+                      Application.DoEvents()
+                      TypeIntoCurrentCell(grid, "Bob")
                       form.CustomersTableBindingNavigatorSaveItem.PerformClick()
                   End Sub)
         Assert.Empty(Messages)

@@ -16,12 +16,17 @@ Public Class EmployeesTests
                       SelectRow(grid, 1)
                       form.BindingNavigatorDeleteItem.PerformClick()
                       form.BindingNavigatorAddNewItem.PerformClick()
-                      SelectRow(grid, 2)
-                      Edit(grid, 2, "Name", "Bob")
+                      ' As the program's message loop would, after the click; then Bob is typed.
+                      Application.DoEvents()
+                      TypeIntoCurrentCell(grid, "Bob")
+                      ' A click on another row commits Bob, and that row stays current.
+                      SelectRow(grid, 0)
+                      Application.DoEvents()
+                      TypeIntoCurrentCell(grid, "Al")
                       form.EmployeesTableBindingNavigatorSaveItem.PerformClick()
                   End Sub)
         Assert.Empty(Messages)
-        Assert.Equal({"1|Ann|Cairo", "3|Dee|", "4|Bob|"}, Stored("SELECT ID, Name, Address FROM EmployeesTable ORDER BY ID"))
+        Assert.Equal({"1|Al|Cairo", "3|Dee|", "4|Bob|"}, Stored("SELECT ID, Name, Address FROM EmployeesTable ORDER BY ID"))
         Assert.Equal({"1", "3", "4"}, form.ViralDataSet.EmployeesTable.Rows.Cast(Of DataRow)().Select(Function(r) r("ID").ToString()))
     End Sub
 
@@ -64,7 +69,7 @@ Public Class EmployeesTests
         Dim form As Global.Viral.Employees = Forms.Employees
         Dim grid As DataGridView = form.EmployeesTableDataGridView
         Answering(Sub()
-                      SelectRow(grid, 1)
+                      ClickRowHeader(grid, 1)
                       form.PaymentsButton.PerformClick()
                   End Sub)
         Assert.Equal(bob, Forms.EmployeeFees.employeeid)

@@ -148,9 +148,22 @@ Public MustInherit Class ProgramTest
         If TypeOf grid.CurrentCell Is DataGridViewCheckBoxCell Then
             grid.CurrentCell.Value = value
         Else
-            grid.BeginEdit(True)
-            grid.EditingControl.Text = CStr(value)
+            TypeIntoCurrentCell(grid, value)
         End If
+    End Sub
+
+    ''' <summary>Types a value into the grid's current cell, as a user who clicks nowhere first would.</summary>
+    Protected Shared Sub TypeIntoCurrentCell(grid As DataGridView, value As Object)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = CStr(value)
+    End Sub
+
+    ''' <summary>Clicks a grid row's header, through the grid's own mouse handling.</summary>
+    Protected Shared Sub ClickRowHeader(grid As DataGridView, index As Integer)
+        Dim row As Rectangle = grid.GetRowDisplayRectangle(index, False)
+        Dim click As New MouseEventArgs(MouseButtons.Left, 1, grid.RowHeadersWidth \ 2, row.Y + row.Height \ 2, 0)
+        Raise(grid, "OnMouseDown", click)
+        Raise(grid, "OnMouseUp", click)
     End Sub
 
     Private Shared Function Cell(row As DataGridViewRow, column As String) As DataGridViewCell
