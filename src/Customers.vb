@@ -92,13 +92,18 @@ Public Class Customers
     Private Sub CustomersTableBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles CustomersTableBindingSource.ListChanged
         ' Mono announces a row added with Add new again when the row is committed, and its grid
         ' then shows a blank row past the list's end that takes typing into the row above it; the
-        ' grid is laid anew from the list once the announcement has been handled.
+        ' grid is laid anew from the list once the announcement has been handled, and the cell that
+        ' was current, which that moves to the row's first column, is made current again.
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
             ' Mono's Add new leaves the current row where it was, so the row it adds, still new unlike
             ' at its second announcement, is made current.
             Dim added As Boolean = CType(CustomersTableBindingSource(e.NewIndex), DataRowView).IsNew
             BeginInvoke(Sub()
-                            If CustomersTableDataGridView.RowCount > CustomersTableBindingSource.Count Then CustomersTableBindingSource.ResetBindings(False)
+                            If CustomersTableDataGridView.RowCount > CustomersTableBindingSource.Count Then
+                                Dim current As Point = CustomersTableDataGridView.CurrentCellAddress
+                                CustomersTableBindingSource.ResetBindings(False)
+                                CustomersTableDataGridView.CurrentCell = CustomersTableDataGridView(current.X, current.Y)
+                            End If
                             If added Then CustomersTableBindingSource.Position = e.NewIndex
                         End Sub)
         End If

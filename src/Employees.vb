@@ -83,13 +83,18 @@ Public Class Employees
     Private Sub EmployeesTableBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles EmployeesTableBindingSource.ListChanged
         ' Mono announces a row added with Add new again when the row is committed, and its grid
         ' then shows a blank row past the list's end that takes typing into the row above it; the
-        ' grid is laid anew from the list once the announcement has been handled.
+        ' grid is laid anew from the list once the announcement has been handled, and the cell that
+        ' was current, which that moves to the row's first column, is made current again.
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
             ' Mono's Add new leaves the current row where it was, so the row it adds, still new unlike
             ' at its second announcement, is made current.
             Dim added As Boolean = CType(EmployeesTableBindingSource(e.NewIndex), DataRowView).IsNew
             BeginInvoke(Sub()
-                            If EmployeesTableDataGridView.RowCount > EmployeesTableBindingSource.Count Then EmployeesTableBindingSource.ResetBindings(False)
+                            If EmployeesTableDataGridView.RowCount > EmployeesTableBindingSource.Count Then
+                                Dim current As Point = EmployeesTableDataGridView.CurrentCellAddress
+                                EmployeesTableBindingSource.ResetBindings(False)
+                                EmployeesTableDataGridView.CurrentCell = EmployeesTableDataGridView(current.X, current.Y)
+                            End If
                             If added Then EmployeesTableBindingSource.Position = e.NewIndex
                         End Sub)
         End If

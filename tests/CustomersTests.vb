@@ -19,10 +19,14 @@ Public Class CustomersTests
                       ' As the program's message loop would, after the click; then Bob is typed.
                       Application.DoEvents()
                       TypeIntoCurrentCell(grid, "Bob")
+                      ' A click on another row's cell commits Bob, and that cell stays current.
+                      ClickCell(grid, 0, "Notes")
+                      Application.DoEvents()
+                      TypeIntoCurrentCell(grid, "k")
                       form.CustomersTableBindingNavigatorSaveItem.PerformClick()
                   End Sub)
         Assert.Empty(Messages)
-        Assert.Equal({"1|Ann|0100", "3|Dee|", "4|Bob|"}, Stored("SELECT ID, Name, Mob_Num FROM CustomersTable ORDER BY ID"))
+        Assert.Equal({"1|Ann|0100|k", "3|Dee||", "4|Bob||"}, Stored("SELECT ID, Name, Mob_Num, Notes FROM CustomersTable ORDER BY ID"))
         Assert.Equal({"1", "3", "4"}, form.ViralDataSet.CustomersTable.Rows.Cast(Of DataRow)().Select(Function(r) r("ID").ToString()))
     End Sub
 

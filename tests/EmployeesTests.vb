@@ -19,14 +19,14 @@ Public Class EmployeesTests
                       ' As the program's message loop would, after the click; then Bob is typed.
                       Application.DoEvents()
                       TypeIntoCurrentCell(grid, "Bob")
-                      ' A click on another row commits Bob, and that row stays current.
-                      SelectRow(grid, 0)
+                      ' A click on another row's cell commits Bob, and that cell stays current.
+                      ClickCell(grid, 0, "Notes")
                       Application.DoEvents()
-                      TypeIntoCurrentCell(grid, "Al")
+                      TypeIntoCurrentCell(grid, "w")
                       form.EmployeesTableBindingNavigatorSaveItem.PerformClick()
                   End Sub)
         Assert.Empty(Messages)
-        Assert.Equal({"1|Al|Cairo", "3|Dee|", "4|Bob|"}, Stored("SELECT ID, Name, Address FROM EmployeesTable ORDER BY ID"))
+        Assert.Equal({"1|Ann|Cairo|w", "3|Dee||", "4|Bob||"}, Stored("SELECT ID, Name, Address, Notes FROM EmployeesTable ORDER BY ID"))
         Assert.Equal({"1", "3", "4"}, form.ViralDataSet.EmployeesTable.Rows.Cast(Of DataRow)().Select(Function(r) r("ID").ToString()))
     End Sub
 

@@ -161,7 +161,17 @@ Public MustInherit Class ProgramTest
     ''' <summary>Clicks a grid row's header, through the grid's own mouse handling.</summary>
     Protected Shared Sub ClickRowHeader(grid As DataGridView, index As Integer)
         Dim row As Rectangle = grid.GetRowDisplayRectangle(index, False)
-        Dim click As New MouseEventArgs(MouseButtons.Left, 1, grid.RowHeadersWidth \ 2, row.Y + row.Height \ 2, 0)
+        ClickAt(grid, grid.RowHeadersWidth \ 2, row.Y + row.Height \ 2)
+    End Sub
+
+    ''' <summary>Clicks a grid cell, through the grid's own mouse handling.</summary>
+    Protected Shared Sub ClickCell(grid As DataGridView, row As Integer, column As String)
+        Dim bounds As Rectangle = grid.GetCellDisplayRectangle(Cell(grid.Rows(row), column).ColumnIndex, row, False)
+        ClickAt(grid, bounds.X + bounds.Width \ 2, bounds.Y + bounds.Height \ 2)
+    End Sub
+
+    Private Shared Sub ClickAt(grid As DataGridView, x As Integer, y As Integer)
+        Dim click As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
         Raise(grid, "OnMouseDown", click)
         Raise(grid, "OnMouseUp", click)
     End Sub
